@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits SlideUI.UIForm
+
+    Friend WithEvents UiButton87 As SlideUI.UIButton
+    Friend WithEvents UiButton88 As SlideUI.UIButton
+    Friend WithEvents UiButton89 As SlideUI.UIButton
+    Friend WithEvents UiButton90 As SlideUI.UIButton
+    Friend WithEvents UiButton91 As SlideUI.UIButton
+    Friend WithEvents UiButton92 As SlideUI.UIButton
+    Friend WithEvents UiButton93 As SlideUI.UIButton
+    Friend WithEvents UiButton94 As SlideUI.UIButton
+    Friend WithEvents UiButton95 As SlideUI.UIButton
+    Friend WithEvents UiButton96 As SlideUI.UIButton
+    Friend WithEvents UiButton97 As SlideUI.UIButton
+    Friend WithEvents UiButton98 As SlideUI.UIButton
+    Friend WithEvents UiButton99 As SlideUI.UIButton
+    Friend WithEvents UiButton100 As SlideUI.UIButton
+    Friend WithEvents UiButton101 As SlideUI.UIButton
+    Friend WithEvents UiButton102 As SlideUI.UIButton
+    Friend WithEvents UiButton103 As SlideUI.UIButton
+    Friend WithEvents UiButton104 As SlideUI.UIButton
+    Friend WithEvents UiButton105 As SlideUI.UIButton
+    Friend WithEvents UiButton106 As SlideUI.UIButton
+    Friend WithEvents UiButton107 As SlideUI.UIButton
+    Friend WithEvents UiButton108 As SlideUI.UIButton
+    Friend WithEvents UiButton109 As SlideUI.UIButton
+    Friend WithEvents UiButton110 As SlideUI.UIButton
+    Friend WithEvents UiButton111 As SlideUI.UIButton
+    Friend WithEvents UiButton112 As SlideUI.UIButton
+    Friend WithEvents UiButton113 As SlideUI.UIButton
+    Friend WithEvents UiButton114 As SlideUI.UIButton
+    Friend WithEvents UiButton115 As SlideUI.UIButton
+    Friend WithEvents UiButton116 As SlideUI.UIButton
+    Friend WithEvents UiButton117 As SlideUI.UIButton
+    Friend WithEvents UiButton118 As SlideUI.UIButton
+    Friend WithEvents UiButton119 As SlideUI.UIButton
+    Friend WithEvents UiButton120 As SlideUI.UIButton
+    Friend WithEvents UiButton121 As SlideUI.UIButton
+    Friend WithEvents UiButton122 As SlideUI.UIButton
+    Friend WithEvents UiButton123 As SlideUI.UIButton
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents UiButton124 As SlideUI.UIButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents UiRadioButton1 As SlideUI.UIRadioButton
+End Class
