@@ -11,18 +11,24 @@ Friend Module FormHelper
 
     ''' <summary>
     ''' Calls start, which runs a message loop, and once inside that loop calls act with the open
-    ''' form. act must end the loop.
+    ''' form. Returns whether act ended the loop; if it did not, the form is closed a tick later.
     ''' </summary>
-    Friend Sub InMessageLoop(start As Action, act As Action(Of Form))
+    Friend Function InMessageLoop(start As Action, act As Action(Of Form)) As Boolean
+        Dim ticks As Integer
         Using timer As New Timer With {.Interval = 200}
             AddHandler timer.Tick, Sub()
-                                       timer.Stop()
-                                       act(Application.OpenForms(0))
+                                       ticks += 1
+                                       If ticks = 1 Then
+                                           act(Application.OpenForms(0))
+                                       Else
+                                           Application.OpenForms(0).Close()
+                                       End If
                                    End Sub
             timer.Start()
             start()
         End Using
-    End Sub
+        Return ticks = 1
+    End Function
 
     Friend Function ElementButtons(form As Form1) As List(Of SlideUI.UIButton)
         Dim buttons As New List(Of SlideUI.UIButton)
