@@ -58,13 +58,8 @@ Public Class TableTests
     <Fact>
     Public Sub OptionsOpenWithTheListResetAndOkClosesThem()
         Using form As Form1 = ShowForm()
-            form.UiButton2.PerformClick()
-            Assert.True(form.Panel2.Visible)
-            Assert.False(form.Label10.Visible)
-            Assert.Equal("LIST ITEMS", form.ComboBox1.SelectedItem)
-            form.UiButton126.PerformClick()
-            Assert.False(form.Panel2.Visible)
-            Assert.True(form.Label10.Visible)
+            OpenThenClose(form, form.UiButton2, form.Panel2, form.UiButton126,
+                          Sub() Assert.Equal("LIST ITEMS", form.ComboBox1.SelectedItem))
         End Using
     End Sub
 
@@ -92,13 +87,23 @@ Public Class TableTests
     <Fact>
     Public Sub InfoOpensAboutAndItsXClosesIt()
         Using form As Form1 = ShowForm()
-            form.UiButton3.PerformClick()
-            Assert.True(form.Panel1.Visible)
-            Assert.False(form.Label10.Visible)
-            form.UiButton125.PerformClick()
-            Assert.False(form.Panel1.Visible)
-            Assert.True(form.Label10.Visible)
+            OpenThenClose(form, form.UiButton3, form.Panel1, form.UiButton125)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Clicks open and checks that panel shows with Label10 hidden, runs whileOpen, then clicks
+    ''' close and checks that panel hides with Label10 back.
+    ''' </summary>
+    Private Shared Sub OpenThenClose(form As Form1, open As Button, panel As Panel, close As Button,
+                                     Optional whileOpen As Action = Nothing)
+        open.PerformClick()
+        Assert.True(panel.Visible)
+        Assert.False(form.Label10.Visible)
+        whileOpen?.Invoke()
+        close.PerformClick()
+        Assert.False(panel.Visible)
+        Assert.True(form.Label10.Visible)
     End Sub
 
     <Fact>
