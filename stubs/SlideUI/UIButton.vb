@@ -205,7 +205,7 @@ Public Class UIButton
         End Using
         ' TextPadding keeps the text off the edge that it is aligned to; centred text uses the
         ' whole width or height, so a short symbol on a small button is not clipped.
-        Dim flags As TextFormatFlags = TextFormatFlags.NoPadding Or TextFormatFlags.SingleLine
+        Dim flags As TextFormatFlags = TextFormatFlags.NoPadding Or TextFormatFlags.WordBreak
         Dim textBounds As Rectangle = ClientRectangle
         Select Case mTextHorizontalAlignment
             Case HorizontalAlignment.Left
