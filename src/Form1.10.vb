@@ -207,13 +207,13 @@ Partial Public Class Form1
         ' The first photo uses the bare element name, e.g. "Neon.jpg", while the second button
         ' adds an "A" suffix, e.g. "NeonA.jpg". Both files must sit in dir. A Bitmap built from a
         ' file keeps that file open while the bitmap is alive.
-        PictureBox3.Image = New Bitmap(dir & "\" & elemento & ".jpg")
+        PictureBox3.Image = New Bitmap(Path.Combine(dir, elemento & ".jpg"))
     End Sub
 
     Private Sub UiButton130_Click(sender As Object, e As EventArgs) Handles UiButton130.Click
         Panel4.Visible = True
         Label11.Text = elemento
-        PictureBox3.Image = New Bitmap(dir & "\" & elemento & "A.jpg")
+        PictureBox3.Image = New Bitmap(Path.Combine(dir, elemento & "A.jpg"))
     End Sub
 
 #End Region

@@ -4,9 +4,9 @@ Partial Public Class Form1
     Inherits SlideUI.UIForm
 
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' CodeBase returns the assembly location as a file URI rather than a plain path, so dir
-        ' holds the directory in that URI form.
-        dir = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+        ' Location is the assembly's plain file path, so dir holds the program's folder, where
+        ' the element files lie.
+        dir = Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
 
         ' All five panels fill the same client area and overlap, so only the Visible flags decide
         ' which panel the user sees.
