@@ -9,14 +9,19 @@ Public Class InfoBoxTests
         Return File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name))
     End Function
 
+    ''' <summary>Checks that the info box is open with title and the text of fileName.</summary>
+    Private Shared Sub AssertInfoBox(form As Form1, title As String, fileName As String)
+        Assert.True(form.Panel3.Visible)
+        Assert.Equal(title, form.Label9.Text)
+        Assert.Equal(FileText(fileName), form.TextBox1.Text)
+    End Sub
+
     <Fact>
     Public Sub TileOpensTheShownElementsText()
         Using form As Form1 = ShowForm()
             form.UiButton27.PerformClick()
             form.UiButton124.PerformClick()
-            Assert.True(form.Panel3.Visible)
-            Assert.Equal("Hydrogen", form.Label9.Text)
-            Assert.Equal(FileText("Hydrogen.txt"), form.TextBox1.Text)
+            AssertInfoBox(form, "Hydrogen", "Hydrogen.txt")
             Assert.False(form.Label10.Visible)
         End Using
     End Sub
@@ -26,9 +31,7 @@ Public Class InfoBoxTests
         Using form As Form1 = ShowForm()
             form.UiButton2.PerformClick()
             form.ComboBox1.SelectedItem = "Neon"
-            Assert.True(form.Panel3.Visible)
-            Assert.Equal("Neon", form.Label9.Text)
-            Assert.Equal(FileText("Neon.txt"), form.TextBox1.Text)
+            AssertInfoBox(form, "Neon", "Neon.txt")
             form.UiButton127.PerformClick()
             form.ComboBox1.SelectedItem = "LIST ITEMS"
             Assert.False(form.Panel3.Visible)
@@ -41,9 +44,7 @@ Public Class InfoBoxTests
         Using form As Form1 = ShowForm()
             form.UiButton2.PerformClick()
             form.UiButton131.PerformClick()
-            Assert.True(form.Panel3.Visible)
-            Assert.Equal("Glossary", form.Label9.Text)
-            Assert.Equal(FileText("glossario.txt"), form.TextBox1.Text)
+            AssertInfoBox(form, "Glossary", "glossario.txt")
             Assert.False(form.UiButton129.Visible OrElse form.UiButton130.Visible)
             form.UiButton127.PerformClick()
             Assert.False(form.Panel3.Visible)
@@ -81,7 +82,7 @@ Public Class InfoBoxTests
             form.UiButton2.PerformClick()
             For Each name As String In form.ComboBox1.Items.Cast(Of String).Skip(1)
                 form.ComboBox1.SelectedItem = name
-                Assert.Equal(FileText(name & ".txt"), form.TextBox1.Text)
+                AssertInfoBox(form, name, name & ".txt")
                 form.UiButton129.PerformClick()
                 form.UiButton128.PerformClick()
                 form.UiButton130.PerformClick()
