@@ -37,4 +37,9 @@ Friend Module FormHelper
         Next
         Return buttons
     End Function
+
+    ''' <summary>The names of the element buttons and markers that show, in order.</summary>
+    Friend Function VisibleButtonNames(form As Form1) As List(Of String)
+        Return ElementButtons(form).Where(Function(b) b.Visible).Select(Function(b) b.Name).OrderBy(Function(n) n).ToList()
+    End Function
 End Module

@@ -10,7 +10,7 @@ Public Class StartTests
                           shown = DirectCast(form, Form1)
                           docks = {shown.Panel1, shown.Panel2, shown.Panel3, shown.Panel4, shown.Panel5}.Select(Function(p) p.Dock).ToList()
                           panel5Visible = shown.Panel5.Visible
-                          buttonsVisible = ElementButtons(shown).Where(Function(b) b.Visible).Count()
+                          buttonsVisible = VisibleButtonNames(shown).Count
                           form.Close()
                       End Sub)
         Assert.All(docks, Sub(dock) Assert.Equal(DockStyle.Fill, dock))

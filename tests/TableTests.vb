@@ -22,12 +22,12 @@ Public Class TableTests
             form.UiRadioButton11.PerformClick()
             Dim nobleGases = {form.UiButton93, form.UiButton92, form.UiButton90, form.UiButton91, form.UiButton89, form.UiButton88, form.UiButton4}
             Assert.Equal(nobleGases.Select(Function(b) b.Name).OrderBy(Function(n) n),
-                         ElementButtons(form).Where(Function(b) b.Visible).Select(Function(b) b.Name).OrderBy(Function(n) n))
+                         VisibleButtonNames(form))
             Assert.False(form.PictureBox1.Visible)
             Assert.Equal("Noble gas", form.Label3.Text)
 
             form.UiRadioButton1.PerformClick()
-            Assert.Equal(120, ElementButtons(form).Where(Function(b) b.Visible).Count())
+            Assert.Equal(120, VisibleButtonNames(form).Count)
             Assert.True(form.PictureBox1.Visible)
         End Using
     End Sub
@@ -49,7 +49,7 @@ Public Class TableTests
                 Dim family As String = form.Label3.Text
                 Assert.NotEqual("", family)
                 Assert.Equal(families.Where(Function(f) f.Value = family).Select(Function(f) f.Key).OrderBy(Function(n) n),
-                             ElementButtons(form).Where(Function(b) b.Visible).Select(Function(b) b.Name).OrderBy(Function(n) n))
+                             VisibleButtonNames(form))
                 form.UiButton126.PerformClick()
             Next
         End Using
