@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>
 ''' The jobs that read the program's data files: the info box, the element list, the glossary and
 ''' the photos.
