@@ -488,8 +488,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub UiButton124_Click(sender As Object, e As EventArgs) Handles UiButton124.Click
         ' The comparison is an exact string match against "?". Every element handler overwrites
-        ' Text with a symbol, and none of the handlers here set it back to "?". So once any
-        ' element has been picked, this warning does not appear again.
+        ' Text with a symbol, and none of the handlers here set it back to "?". Only
+        ' visualizzatasti does, so after a family filter or All items this warning appears again.
         If UiButton124.Text = "?" Then
             ' The error popup is shown with Me as owner, so it opens over this form. Nothing else
             ' changes on this path, so the labels and elemento keep their previous values.

@@ -149,8 +149,8 @@ Partial Public Class Form1
 
     End Sub
     ''' <summary>
-    ''' Closes the info panel. visualizzatasti empties Label10's text but never changes its
-    ''' visibility, so only this handler makes it visible.
+    ''' Closes the Options panel. visualizzatasti empties Label10's text but never changes its
+    ''' visibility, so this handler makes it visible again.
     ''' </summary>
     Private Sub UiButton126_Click(sender As Object, e As EventArgs) Handles UiButton126.Click
         Panel2.Visible = False
