@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-Imports System.Security.Cryptography
 Partial Public Class Form1
     Inherits SlideUI.UIForm
 

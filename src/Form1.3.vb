@@ -1,5 +1,3 @@
-Imports SlideUI
-
 Partial Public Class Form1
     Inherits SlideUI.UIForm
 

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.IO
 Partial Public Class Form1
     Inherits SlideUI.UIForm
