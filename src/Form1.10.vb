@@ -2,12 +2,6 @@ Imports System.IO
 Partial Public Class Form1
     Inherits SlideUI.UIForm
 
-#Region "Variabili"
-
-#End Region
-#Region "Controlli"
-
-#End Region
 #Region "Noble gas"
 
     ''' <summary>
@@ -136,7 +130,7 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "apri Panel"
+#Region "chiudi Panel1"
     ''' <summary>
     ''' This hides Panel1 and shows Label10 in its place.
     ''' </summary>
@@ -220,13 +214,10 @@ Partial Public Class Form1
 
 #Region "controllo risoluzione"
     Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles Me.Resize
-        ' su holds the same rectangle that the next line reads again through
-        ' Screen.PrimaryScreen.Bounds.
-        Dim su As Rectangle = Screen.PrimaryScreen.Bounds
         ' The test uses the primary screen's bounds, not the form's size, so resizing the window
         ' never changes the outcome. Only screen orientation does: portrait (height greater than
         ' width) hides Panel5, while landscape or a square screen shows it.
-        If su.Height > Screen.PrimaryScreen.Bounds.Width Then
+        If Screen.PrimaryScreen.Bounds.Height > Screen.PrimaryScreen.Bounds.Width Then
             Panel5.Visible = False
         Else
             Panel5.Visible = True
