@@ -48,8 +48,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The debugger steps over this constructor. InitializeComponent must run before anything else
-    ''' here, because every WithEvents field below stays Nothing until it creates and wires the
-    ''' controls.
+    ''' here, because every WithEvents field of the form stays Nothing until it creates and wires
+    ''' the controls.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
